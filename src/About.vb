@@ -1,0 +1,7 @@
+Public Class About
+
+    Private Sub About_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Label1.Text = My.Application.Info.ProductName
+        Label2.Text = "Version " & My.Application.Info.Version.ToString
+    End Sub
+End Class
