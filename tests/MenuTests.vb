@@ -1,5 +1,3 @@
-Imports System.IO
-
 ' Each test drives the real forms through Form1's menu items, as a user does.
 Public Class MenuTests
 
@@ -61,7 +59,7 @@ Public Class MenuTests
 
     <Fact>
     Public Sub OpenHandsTheConfirmedFileToThePlayerAndCancelChangesNothing()
-        Dim media As String = Path.GetTempFileName()
+        Dim media As String = IO.Path.GetTempFileName()
         Using main As Form1 = ShowMainForm()
             main.OpenFileDialog1.FileName = media
             AnswerFileDialog("Open")
@@ -69,7 +67,7 @@ Public Class MenuTests
             Assert.Equal(media, main.AxWindowsMediaPlayer1.URL)
             Assert.Equal(media, main.AxWindowsMediaPlayer1.Text)
 
-            main.OpenFileDialog1.FileName = Path.GetTempFileName()
+            main.OpenFileDialog1.FileName = IO.Path.GetTempFileName()
             AnswerFileDialog("Cancel")
             main.OpenToolStripMenuItem.PerformClick()
             Assert.Equal(media, main.AxWindowsMediaPlayer1.URL)
