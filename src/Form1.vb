@@ -11,6 +11,8 @@ Public Class Form1
 
     Private Sub FullScreenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FullScreenToolStripMenuItem.Click
         ' With no border the maximized form has no title bar, and the menu stays above the player.
+        ' A form already maximized is restored first, so that maximizing again fills the whole screen.
+        Me.WindowState = FormWindowState.Normal
         Me.FormBorderStyle = Windows.Forms.FormBorderStyle.None
         Me.WindowState = FormWindowState.Maximized
     End Sub
